@@ -23,6 +23,8 @@ Public Class Form3
             ' loading are not written.
             OleDbDataAdapter1.Update(DataSet11)
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
         MessageBox.Show("Programet är uppdaterat")
     End Sub

@@ -49,7 +49,8 @@ Public Class Form5
             ' so an ID typed in the grid is not sent.
             OleDbDataAdapter2.Update(DataSet41)
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         End Try
 
         MessageBox.Show("Programet är uppdaterat")

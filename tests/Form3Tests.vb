@@ -48,7 +48,7 @@ Public Class Form3Tests
         ny("Barn20") = "Olle"
         personer.Rows.Add(ny)
         Click(f, "Button1")
-        Assert.Equal(1, Messages)
+        Assert.Equal({"Programet är uppdaterat"}, Messages)
         Dim rows As DataTable = Sql("SELECT Förnamn, Födelseort, Generation, Barn20 FROM Slang_in ORDER BY ID")
         Assert.Equal({"Anna", "Eva"}, Values(rows, "Förnamn"))
         Assert.Equal({"Växjö", ""}, Values(rows, "Födelseort"))
@@ -57,14 +57,14 @@ Public Class Form3Tests
     End Sub
 
     <Fact>
-    Public Sub SparaKeepsARowChangedSinceItWasLoaded()
+    Public Sub SparaShowsTheErrorAndKeepsARowChangedSinceItWasLoaded()
         Sql("INSERT INTO Slang_in(Förnamn, Efternamn) VALUES ('Anna', 'Lind')")
         Dim f As Form3 = Shown(Of Form3)()
         Click(f, "Button3")
         Sql("UPDATE Slang_in SET Efternamn = 'Berg'")
         f.DataSet11.Slang_in.Rows(0)("Förnamn") = "Annika"
         Click(f, "Button1")
-        Assert.Equal(1, Messages)
+        Assert.DoesNotContain("Programet är uppdaterat", Assert.Single(Messages))
         Assert.Equal({"Anna"}, Values(Sql("SELECT Förnamn FROM Slang_in"), "Förnamn"))
     End Sub
 

@@ -44,11 +44,23 @@ Public Class Form5Tests
         f.DataSet41.Ftg.Rows(0)("Hemort") = "Växjö"
         f.DataSet41.Ftg.AddFtgRow("Per", "Eva", Nothing, "Gifta", 99)
         Click(f, "Button2")
-        Assert.Equal(1, Messages)
+        Assert.Equal({"Programet är uppdaterat"}, Messages)
         Dim rows As DataTable = Sql("SELECT Make, Hemort, ID FROM Ftg ORDER BY ID")
         Assert.Equal({"Karl", "Per"}, Values(rows, "Make"))
         Assert.Equal({"Växjö", ""}, Values(rows, "Hemort"))
         Assert.Equal({"1", "2"}, Values(rows, "ID"))
+    End Sub
+
+    <Fact>
+    Public Sub SparaShowsTheErrorForARowChangedSinceItWasLoaded()
+        Sql("INSERT INTO Ftg(Make, Maka) VALUES ('Karl', 'Anna')")
+        Dim f As Form5 = Shown(Of Form5)()
+        Click(f, "Button3")
+        Sql("UPDATE Ftg SET Hemort = 'Malmö'")
+        f.DataSet41.Ftg(0).Maka = "Annika"
+        Click(f, "Button2")
+        Assert.DoesNotContain("Programet är uppdaterat", Assert.Single(Messages))
+        Assert.Equal({"Anna"}, Values(Sql("SELECT Maka FROM Ftg"), "Maka"))
     End Sub
 
     <Fact>
@@ -73,6 +85,6 @@ Public Class Form5Tests
             Assert.Equal({"Make" & n}, Values(Sql("SELECT Make FROM Ftg"), "Make"))
             Assert.Empty(Sql("SELECT * FROM Slang_in").Rows)
         Next
-        Assert.Equal(48, Messages)
+        Assert.Equal(48, Messages.Count)
     End Sub
 End Class

@@ -27,7 +27,7 @@ Public Class Form6Tests
         f.DataSet51.Användare.Rows(0)("Lösen") = "ny"
         f.DataSet51.Användare.Rows.Add("per", "z")
         Click(f, "Button1")
-        Assert.Equal(1, Messages)
+        Assert.Equal({"Databasen är uppdaterad"}, Messages)
         Dim rows As DataTable = Sql("SELECT Anv, Lösen, ID FROM Användare ORDER BY ID")
         Assert.Equal({"admin", "per"}, Values(rows, "Anv"))
         Assert.Equal({"ny", "z"}, Values(rows, "Lösen"))

@@ -4,7 +4,7 @@ Imports Mono.Data.Sqlite
 
 ' What the job tests share: a temporary working folder holding slang.mdb, made from the schema, where
 ' the OleDb stand-in and Form5's FileCopy reach it under MONO_IOMAP=all; shown forms; and message
-' boxes closed as they appear, and counted.
+' boxes closed as they appear, and their texts kept in order.
 Public MustInherit Class Harness
     Implements IDisposable
 
@@ -12,7 +12,7 @@ Public MustInherit Class Harness
     Private ReadOnly Start As String = Environment.CurrentDirectory
     Private ReadOnly Folder As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
     Private WithEvents Closer As New Timer With {.Interval = 20}
-    Protected Messages As Integer
+    Protected Messages As New List(Of String)
 
     Protected Sub New()
         Directory.CreateDirectory(Path.Combine(Folder, Path.GetDirectoryName(Databas)))
@@ -59,7 +59,7 @@ Public MustInherit Class Harness
     Private Sub Closer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Closer.Tick
         For Each form As Form In Application.OpenForms.Cast(Of Form)().ToArray()
             If form.GetType().Name = "MessageBoxForm" Then
-                Messages += 1
+                Messages.Add(CStr(form.GetType().GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(form)))
                 form.Close()
             End If
         Next
