@@ -31,6 +31,7 @@ Public Class Form3
 
     Private Sub Button3_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
+        DataSet11.Clear()
         OleDbDataAdapter1.Fill(DataSet11)
     End Sub
 

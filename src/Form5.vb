@@ -58,8 +58,9 @@ Public Class Form5
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
-        ' Loads the whole Ftg table with no filter. Nothing is cleared first, so each click
-        ' appends every row again.
+        ' Loads the whole Ftg table with no filter. Clearing first keeps each click from
+        ' appending every row again; like Sök, it drops edits not yet saved with Spara.
+        DataSet41.Clear()
         OleDbDataAdapter2.Fill(DataSet41)
     End Sub
 

@@ -28,6 +28,7 @@ Public Class Form6
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        DataSet51.Clear()
         OleDbDataAdapter1.Fill(DataSet51)
 
     End Sub

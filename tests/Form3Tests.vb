@@ -11,6 +11,8 @@ Public Class Form3Tests
         Assert.Equal({"Anna", "Per"}, Values(f.DataSet11.Slang_in, "Förnamn"))
         Assert.Equal({"1", "2"}, Values(f.DataSet11.Slang_in, "Generation"))
         Assert.Equal({"Olle", ""}, Values(f.DataSet11.Slang_in, "Barn20"))
+        Click(f, "Button3")
+        Assert.Equal({"Anna", "Per"}, Values(f.DataSet11.Slang_in, "Förnamn"))
     End Sub
 
     <Fact>

@@ -16,13 +16,13 @@ Public Class Form5Tests
     End Sub
 
     <Fact>
-    Public Sub HamtaAppendsEveryMarriage()
+    Public Sub HamtaLoadsEveryMarriageOnce()
         Sql("INSERT INTO Ftg(Make, Maka) VALUES ('Karl', 'Anna'), ('Per', 'Eva')")
         Dim f As Form5 = Shown(Of Form5)()
         Click(f, "Button3")
         Assert.Equal({"Karl", "Per"}, Values(f.DataSet41.Ftg, "Make"))
         Click(f, "Button3")
-        Assert.Equal({"Karl", "Per", "Karl", "Per"}, Values(f.DataSet41.Ftg, "Make"))
+        Assert.Equal({"Karl", "Per"}, Values(f.DataSet41.Ftg, "Make"))
     End Sub
 
     <Fact>

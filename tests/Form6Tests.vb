@@ -8,6 +8,8 @@ Public Class Form6Tests
         Click(f, "Button3")
         Assert.Equal({"admin", "anna"}, Values(f.DataSet51.Användare, "Anv"))
         Assert.Equal({"1", "2"}, Values(f.DataSet51.Användare, "ID"))
+        Click(f, "Button3")
+        Assert.Equal({"admin", "anna"}, Values(f.DataSet51.Användare, "Anv"))
     End Sub
 
     <Fact>
