@@ -9,7 +9,7 @@ if [ -n "$missing" ]; then
   apt-get update -qq
   DEBIAN_FRONTEND=noninteractive apt-get install -y -qq $missing >/dev/null
 fi
-pgrep -x cupsd >/dev/null || cupsd </dev/null >/dev/null 2>&1
+lpstat -r 2>/dev/null | grep -q "is running" || cupsd </dev/null >/dev/null 2>&1
 for i in $(seq 20); do lpstat -r 2>/dev/null | grep -q "is running" && break; sleep 0.5; done
 lpstat -p PDF >/dev/null 2>&1 || lpadmin -p PDF -v cups-pdf:/ -E -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 lpadmin -d PDF
